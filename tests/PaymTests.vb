@@ -57,10 +57,10 @@ Public Class PaymTests
 
     <Fact>
     Public Sub PostBackKeepsTypedValues()
+        Dim typed As New Dictionary(Of String, String) From {
+            {"txtPatpay", "1250.50"}, {"txtCashAmt", "1000.00"}, {"txtBankName", "State Bank & Co"},
+            {"txtCardNo", "4111 1111"}, {"txtCardExpDate", "12/28"}}
         For Each isPartial In {True, False}
-            Dim typed As New Dictionary(Of String, String) From {
-                {"txtPatpay", "1250.50"}, {"txtCashAmt", "1000.00"}, {"txtBankName", "State Bank & Co"},
-                {"txtCardNo", "4111 1111"}, {"txtCardExpDate", "12/28"}}
             Dim response As HttpResponseMessage = PostBack(New Dictionary(Of String, String)(typed), isPartial)
             Dim body As String = response.Content.ReadAsStringAsync().Result
             Assert.Equal(HttpStatusCode.OK, response.StatusCode)
