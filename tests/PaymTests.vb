@@ -17,10 +17,6 @@ Public Class PaymTests
         {"Card Name", "txtCreditCardName"}, {"Auth Code", "txtauthcode"},
         {"Receipt No", "txtReceiptNo"}, {"Card Exp Date", "txtCardExpDate"}}
 
-    Private Shared Function Hidden(page As String, name As String) As String
-        Return Regex.Match(page, "id=""" & name & """ value=""([^""]*)""").Groups(1).Value
-    End Function
-
     Private Shared Function FieldValue(page As String, id As String) As String
         Dim input As String = Regex.Match(page, "<input[^>]*id=""" & id & """[^>]*>").Value
         Return WebUtility.HtmlDecode(Regex.Match(input, "value=""([^""]*)""").Groups(1).Value)
@@ -29,8 +25,8 @@ Public Class PaymTests
     ' Posts the fields with the view state of a freshly opened page; a partial postback is sent as PageRequestManager sends it for UpdatePanel1.
     Private Shared Function PostBack(fields As Dictionary(Of String, String), isPartial As Boolean) As HttpResponseMessage
         Dim page As String = Client.GetStringAsync(PageUrl).Result
-        fields("__VIEWSTATE") = Hidden(page, "__VIEWSTATE")
-        fields("__EVENTVALIDATION") = Hidden(page, "__EVENTVALIDATION")
+        fields("__VIEWSTATE") = FieldValue(page, "__VIEWSTATE")
+        fields("__EVENTVALIDATION") = FieldValue(page, "__EVENTVALIDATION")
         If isPartial Then
             fields("ScriptManager1") = "UpdatePanel1|UpdatePanel1"
             fields("__EVENTTARGET") = "UpdatePanel1"
